@@ -1,0 +1,614 @@
+Partial Class frmLoader
+	Inherits System.Windows.Forms.Form
+#Region "Windows Form Designer generated code "
+	<System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart4()
+		Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(frmLoader))
+		_lblSlide_37.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_37.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_37.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_37.Location = New System.Drawing.Point(8, 123)
+		_lblSlide_37.Name = "_lblSlide_37"
+		_lblSlide_37.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_37.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_37.TabIndex = 91
+		_lblSlide_36.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_36.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_36.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_36.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_36.Location = New System.Drawing.Point(8, 132)
+		_lblSlide_36.Name = "_lblSlide_36"
+		_lblSlide_36.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_36.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_36.TabIndex = 90
+		_lblSlide_35.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_35.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_35.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_35.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_35.Location = New System.Drawing.Point(8, 141)
+		_lblSlide_35.Name = "_lblSlide_35"
+		_lblSlide_35.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_35.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_35.TabIndex = 89
+		_lblSlide_34.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_34.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_34.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_34.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_34.Location = New System.Drawing.Point(8, 150)
+		_lblSlide_34.Name = "_lblSlide_34"
+		_lblSlide_34.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_34.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_34.TabIndex = 88
+		_lblSlide_33.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_33.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_33.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_33.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_33.Location = New System.Drawing.Point(8, 159)
+		_lblSlide_33.Name = "_lblSlide_33"
+		_lblSlide_33.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_33.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_33.TabIndex = 87
+		_lblSlide_32.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_32.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_32.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_32.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_32.Location = New System.Drawing.Point(8, 168)
+		_lblSlide_32.Name = "_lblSlide_32"
+		_lblSlide_32.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_32.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_32.TabIndex = 86
+		_lblSlide_31.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_31.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_31.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_31.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_31.Location = New System.Drawing.Point(8, 177)
+		_lblSlide_31.Name = "_lblSlide_31"
+		_lblSlide_31.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_31.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_31.TabIndex = 85
+		_lblSlide_30.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_30.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_30.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_30.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_30.Location = New System.Drawing.Point(8, 186)
+		_lblSlide_30.Name = "_lblSlide_30"
+		_lblSlide_30.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_30.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_30.TabIndex = 84
+		_lblSlide_29.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_29.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_29.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_29.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_29.Location = New System.Drawing.Point(8, 195)
+		_lblSlide_29.Name = "_lblSlide_29"
+		_lblSlide_29.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_29.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_29.TabIndex = 83
+		_lblSlide_28.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_28.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_28.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_28.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_28.Location = New System.Drawing.Point(8, 204)
+		_lblSlide_28.Name = "_lblSlide_28"
+		_lblSlide_28.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_28.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_28.TabIndex = 82
+		_lblSlide_27.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_27.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_27.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_27.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_27.Location = New System.Drawing.Point(8, 213)
+		_lblSlide_27.Name = "_lblSlide_27"
+		_lblSlide_27.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_27.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_27.TabIndex = 81
+		_lblSlide_26.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_26.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_26.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_26.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_26.Location = New System.Drawing.Point(8, 221)
+		_lblSlide_26.Name = "_lblSlide_26"
+		_lblSlide_26.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_26.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_26.TabIndex = 80
+		_lblSlide_25.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_25.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_25.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_25.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_25.Location = New System.Drawing.Point(8, 230)
+		_lblSlide_25.Name = "_lblSlide_25"
+		_lblSlide_25.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_25.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_25.TabIndex = 79
+		_lblSlide_24.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_24.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_24.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_24.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_24.Location = New System.Drawing.Point(8, 239)
+		_lblSlide_24.Name = "_lblSlide_24"
+		_lblSlide_24.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_24.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_24.TabIndex = 78
+		_lblSlide_23.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_23.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_23.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_23.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_23.Location = New System.Drawing.Point(8, 248)
+		_lblSlide_23.Name = "_lblSlide_23"
+		_lblSlide_23.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_23.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_23.TabIndex = 77
+		_lblSlide_22.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_22.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_22.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_22.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_22.Location = New System.Drawing.Point(8, 257)
+		_lblSlide_22.Name = "_lblSlide_22"
+		_lblSlide_22.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_22.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_22.TabIndex = 76
+		_lblSlide_21.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_21.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_21.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_21.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_21.Location = New System.Drawing.Point(8, 266)
+		_lblSlide_21.Name = "_lblSlide_21"
+		_lblSlide_21.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_21.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_21.TabIndex = 75
+		_lblSlide_20.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_20.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_20.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_20.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_20.Location = New System.Drawing.Point(8, 275)
+		_lblSlide_20.Name = "_lblSlide_20"
+		_lblSlide_20.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_20.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_20.TabIndex = 74
+		_lblSlide_19.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_19.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_19.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_19.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_19.Location = New System.Drawing.Point(8, 284)
+		_lblSlide_19.Name = "_lblSlide_19"
+		_lblSlide_19.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_19.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_19.TabIndex = 73
+		_lblSlide_18.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_18.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_18.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_18.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_18.Location = New System.Drawing.Point(8, 293)
+		_lblSlide_18.Name = "_lblSlide_18"
+		_lblSlide_18.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_18.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_18.TabIndex = 72
+		_lblSlide_17.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_17.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_17.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_17.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_17.Location = New System.Drawing.Point(8, 302)
+		_lblSlide_17.Name = "_lblSlide_17"
+		_lblSlide_17.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_17.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_17.TabIndex = 71
+		_lblSlide_16.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_16.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_16.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_16.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_16.Location = New System.Drawing.Point(8, 311)
+		_lblSlide_16.Name = "_lblSlide_16"
+		_lblSlide_16.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_16.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_16.TabIndex = 70
+		_lblSlide_15.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_15.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_15.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_15.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_15.Location = New System.Drawing.Point(8, 320)
+		_lblSlide_15.Name = "_lblSlide_15"
+		_lblSlide_15.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_15.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_15.TabIndex = 69
+		_lblSlide_14.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_14.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_14.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_14.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_14.Location = New System.Drawing.Point(8, 329)
+		_lblSlide_14.Name = "_lblSlide_14"
+		_lblSlide_14.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_14.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_14.TabIndex = 68
+		_lblSlide_13.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_13.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_13.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_13.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_13.Location = New System.Drawing.Point(8, 338)
+		_lblSlide_13.Name = "_lblSlide_13"
+		_lblSlide_13.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_13.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_13.TabIndex = 67
+		_lblSlide_12.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_12.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_12.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_12.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_12.Location = New System.Drawing.Point(8, 347)
+		_lblSlide_12.Name = "_lblSlide_12"
+		_lblSlide_12.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_12.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_12.TabIndex = 66
+		_lblSlide_11.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_11.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_11.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_11.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_11.Location = New System.Drawing.Point(8, 355)
+		_lblSlide_11.Name = "_lblSlide_11"
+		_lblSlide_11.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_11.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_11.TabIndex = 65
+		_lblSlide_10.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_10.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_10.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_10.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_10.Location = New System.Drawing.Point(8, 364)
+		_lblSlide_10.Name = "_lblSlide_10"
+		_lblSlide_10.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_10.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_10.TabIndex = 64
+		_lblSlide_9.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_9.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_9.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_9.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_9.Location = New System.Drawing.Point(8, 373)
+		_lblSlide_9.Name = "_lblSlide_9"
+		_lblSlide_9.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_9.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_9.TabIndex = 63
+		_lblSlide_8.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_8.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_8.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_8.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_8.Location = New System.Drawing.Point(8, 382)
+		_lblSlide_8.Name = "_lblSlide_8"
+		_lblSlide_8.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_8.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_8.TabIndex = 62
+		_lblSlide_7.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_7.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_7.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_7.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_7.Location = New System.Drawing.Point(8, 391)
+		_lblSlide_7.Name = "_lblSlide_7"
+		_lblSlide_7.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_7.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_7.TabIndex = 61
+		_lblSlide_6.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_6.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_6.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_6.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_6.Location = New System.Drawing.Point(8, 400)
+		_lblSlide_6.Name = "_lblSlide_6"
+		_lblSlide_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_6.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_6.TabIndex = 60
+		_lblSlide_5.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_5.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_5.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_5.Location = New System.Drawing.Point(8, 409)
+		_lblSlide_5.Name = "_lblSlide_5"
+		_lblSlide_5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_5.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_5.TabIndex = 59
+		_lblSlide_4.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_4.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_4.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_4.Location = New System.Drawing.Point(8, 418)
+		_lblSlide_4.Name = "_lblSlide_4"
+		_lblSlide_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_4.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_4.TabIndex = 58
+		_lblSlide_3.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_3.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_3.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_3.Location = New System.Drawing.Point(8, 427)
+		_lblSlide_3.Name = "_lblSlide_3"
+		_lblSlide_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_3.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_3.TabIndex = 57
+		_lblSlide_2.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_2.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_2.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_2.Location = New System.Drawing.Point(8, 436)
+		_lblSlide_2.Name = "_lblSlide_2"
+		_lblSlide_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_2.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_2.TabIndex = 56
+		_lblSlide_1.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_1.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_1.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_1.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_1.Location = New System.Drawing.Point(8, 445)
+		_lblSlide_1.Name = "_lblSlide_1"
+		_lblSlide_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_1.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_1.TabIndex = 55
+		_lblSlide_0.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_0.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_0.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_0.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_0.Location = New System.Drawing.Point(8, 454)
+		_lblSlide_0.Name = "_lblSlide_0"
+		_lblSlide_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_0.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_0.TabIndex = 54
+		Timer1.Interval = 400
+		frmArm.BackColor = System.Drawing.SystemColors.Control
+		frmArm.Controls.Add(_lblSlide_201)
+		frmArm.ForeColor = System.Drawing.SystemColors.ControlText
+		frmArm.Location = New System.Drawing.Point(256, 216)
+		frmArm.Name = "frmArm"
+		frmArm.Padding = New System.Windows.Forms.Padding(0)
+		frmArm.RightToLeft = System.Windows.Forms.RightToLeft.No
+		frmArm.Size = New System.Drawing.Size(82, 49)
+		frmArm.TabIndex = 20
+		frmArm.TabStop = False
+		frmArm.Text = "Arm "
+		_lblSlide_201.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_201.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_201.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_201.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_201.Location = New System.Drawing.Point(21, 21)
+		_lblSlide_201.Name = "_lblSlide_201"
+		_lblSlide_201.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_201.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_201.TabIndex = 256
+		frmStatus.BackColor = System.Drawing.SystemColors.Control
+		frmStatus.Controls.Add(lblStallError)
+		frmStatus.Controls.Add(lblHallEffectError)
+		frmStatus.Controls.Add(lblSlideSensorError)
+		frmStatus.Controls.Add(lblCommsError)
+		frmStatus.Controls.Add(lblCassetteNotScanned)
+		frmStatus.Controls.Add(lblBarCodeError)
+		frmStatus.Controls.Add(lblNotIdle)
+		frmStatus.Controls.Add(lblNotAtLoad)
+		frmStatus.Controls.Add(lblSlideOnStage)
+		frmStatus.Controls.Add(lblSlideOnArm)
+		frmStatus.Controls.Add(lblInvalidCassette)
+		frmStatus.Controls.Add(lblInvalidSlide)
+		frmStatus.Controls.Add(lblNotSetup)
+		frmStatus.Controls.Add(lblNotInitialised)
+		frmStatus.Controls.Add(lblNotConnected)
+		frmStatus.Controls.Add(lblError)
+		frmStatus.ForeColor = System.Drawing.SystemColors.ControlText
+		frmStatus.Location = New System.Drawing.Point(348, 40)
+		frmStatus.Name = "frmStatus"
+		frmStatus.Padding = New System.Windows.Forms.Padding(0)
+		frmStatus.RightToLeft = System.Windows.Forms.RightToLeft.No
+		frmStatus.Size = New System.Drawing.Size(137, 425)
+		frmStatus.TabIndex = 9
+		frmStatus.TabStop = False
+		frmStatus.Text = "System Status"
+		lblError.BackColor = System.Drawing.SystemColors.Control
+		lblError.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		lblError.Cursor = System.Windows.Forms.Cursors.Default
+		lblError.ForeColor = System.Drawing.SystemColors.ControlText
+		lblError.Location = New System.Drawing.Point(8, 32)
+		lblError.Name = "lblError"
+		lblError.RightToLeft = System.Windows.Forms.RightToLeft.No
+		lblError.Size = New System.Drawing.Size(120, 17)
+		lblError.TabIndex = 10
+		lblError.Text = "ERROR"
+		lblError.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		btnStop.BackColor = System.Drawing.SystemColors.Control
+		btnStop.Cursor = System.Windows.Forms.Cursors.Default
+		btnStop.Enabled = False
+		btnStop.ForeColor = System.Drawing.SystemColors.ControlText
+		btnStop.Location = New System.Drawing.Point(256, 480)
+		btnStop.Name = "btnStop"
+		btnStop.RightToLeft = System.Windows.Forms.RightToLeft.No
+		btnStop.Size = New System.Drawing.Size(82, 33)
+		btnStop.TabIndex = 8
+		btnStop.Text = "STOP"
+		btnStop.UseVisualStyleBackColor = False
+		frmStage.BackColor = System.Drawing.SystemColors.Control
+		frmStage.Controls.Add(_lblSlide_200)
+		frmStage.Cursor = System.Windows.Forms.Cursors.Default
+		frmStage.ForeColor = System.Drawing.SystemColors.ControlText
+		frmStage.Location = New System.Drawing.Point(255, 290)
+		frmStage.Name = "frmStage"
+		frmStage.Padding = New System.Windows.Forms.Padding(0)
+		frmStage.RightToLeft = System.Windows.Forms.RightToLeft.No
+		frmStage.Size = New System.Drawing.Size(83, 49)
+		frmStage.TabIndex = 7
+		frmStage.TabStop = False
+		frmStage.Text = "Stage"
+		_lblSlide_200.BackColor = System.Drawing.SystemColors.Control
+		_lblSlide_200.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		_lblSlide_200.Cursor = System.Windows.Forms.Cursors.Default
+		_lblSlide_200.ForeColor = System.Drawing.SystemColors.ControlText
+		_lblSlide_200.Location = New System.Drawing.Point(23, 25)
+		_lblSlide_200.Name = "_lblSlide_200"
+		_lblSlide_200.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_lblSlide_200.Size = New System.Drawing.Size(40, 7)
+		_lblSlide_200.TabIndex = 255
+		frmSlideStates.BackColor = System.Drawing.SystemColors.Control
+		frmSlideStates.Controls.Add(Label5)
+		frmSlideStates.Controls.Add(Label4)
+		frmSlideStates.Controls.Add(Label3)
+		frmSlideStates.Controls.Add(Label2)
+		frmSlideStates.Controls.Add(_Label1_6)
+		frmSlideStates.Controls.Add(_Label1_2)
+		frmSlideStates.Controls.Add(_Label1_1)
+		frmSlideStates.Controls.Add(_Label1_4)
+		frmSlideStates.ForeColor = System.Drawing.SystemColors.ControlText
+		frmSlideStates.Location = New System.Drawing.Point(256, 40)
+		frmSlideStates.Name = "frmSlideStates"
+		frmSlideStates.Padding = New System.Windows.Forms.Padding(0)
+		frmSlideStates.RightToLeft = System.Windows.Forms.RightToLeft.No
+		frmSlideStates.Size = New System.Drawing.Size(82, 161)
+		frmSlideStates.TabIndex = 2
+		frmSlideStates.TabStop = False
+		frmSlideStates.Text = "Slide States"
+		Label5.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer))
+		Label5.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Label5.Cursor = System.Windows.Forms.Cursors.Default
+		Label5.ForeColor = System.Drawing.SystemColors.ControlText
+		Label5.Location = New System.Drawing.Point(16, 120)
+		Label5.Name = "Label5"
+		Label5.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Label5.Size = New System.Drawing.Size(40, 7)
+		Label5.TabIndex = 757
+		Label4.BackColor = System.Drawing.Color.Blue
+		Label4.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Label4.Cursor = System.Windows.Forms.Cursors.Default
+		Label4.ForeColor = System.Drawing.SystemColors.ControlText
+		Label4.Location = New System.Drawing.Point(16, 88)
+		Label4.Name = "Label4"
+		Label4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Label4.Size = New System.Drawing.Size(40, 7)
+		Label4.TabIndex = 756
+		Label3.BackColor = System.Drawing.Color.Green
+		Label3.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Label3.Cursor = System.Windows.Forms.Cursors.Default
+		Label3.ForeColor = System.Drawing.SystemColors.ControlText
+		Label3.Location = New System.Drawing.Point(16, 56)
+		Label3.Name = "Label3"
+		Label3.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Label3.Size = New System.Drawing.Size(40, 7)
+		Label3.TabIndex = 755
+		Label2.BackColor = System.Drawing.SystemColors.Control
+		Label2.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
+		Label2.Cursor = System.Windows.Forms.Cursors.Default
+		Label2.ForeColor = System.Drawing.SystemColors.ControlText
+		Label2.Location = New System.Drawing.Point(16, 24)
+		Label2.Name = "Label2"
+		Label2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Label2.Size = New System.Drawing.Size(40, 7)
+		Label2.TabIndex = 754
+		_Label1_6.BackColor = System.Drawing.SystemColors.Control
+		_Label1_6.Cursor = System.Windows.Forms.Cursors.Default
+		_Label1_6.ForeColor = System.Drawing.SystemColors.ControlText
+		_Label1_6.Location = New System.Drawing.Point(13, 128)
+		_Label1_6.Name = "_Label1_6"
+		_Label1_6.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_Label1_6.Size = New System.Drawing.Size(49, 25)
+		_Label1_6.TabIndex = 6
+		_Label1_6.Text = "In Transit"
+		_Label1_6.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		_Label1_2.BackColor = System.Drawing.SystemColors.Control
+		_Label1_2.Cursor = System.Windows.Forms.Cursors.Default
+		_Label1_2.ForeColor = System.Drawing.SystemColors.ControlText
+		_Label1_2.Location = New System.Drawing.Point(16, 96)
+		_Label1_2.Name = "_Label1_2"
+		_Label1_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_Label1_2.Size = New System.Drawing.Size(41, 17)
+		_Label1_2.TabIndex = 5
+		_Label1_2.Text = "Used"
+		_Label1_2.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		_Label1_1.BackColor = System.Drawing.SystemColors.Control
+		_Label1_1.Cursor = System.Windows.Forms.Cursors.Default
+		_Label1_1.ForeColor = System.Drawing.SystemColors.ControlText
+		_Label1_1.Location = New System.Drawing.Point(16, 64)
+		_Label1_1.Name = "_Label1_1"
+		_Label1_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_Label1_1.Size = New System.Drawing.Size(41, 17)
+		_Label1_1.TabIndex = 4
+		_Label1_1.Text = "Fitted"
+		_Label1_1.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		_Label1_4.BackColor = System.Drawing.SystemColors.Control
+		_Label1_4.Cursor = System.Windows.Forms.Cursors.Default
+		_Label1_4.ForeColor = System.Drawing.SystemColors.ControlText
+		_Label1_4.Location = New System.Drawing.Point(16, 32)
+		_Label1_4.Name = "_Label1_4"
+		_Label1_4.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_Label1_4.Size = New System.Drawing.Size(41, 25)
+		_Label1_4.TabIndex = 3
+		_Label1_4.Text = "Empty"
+		_Label1_4.TextAlign = System.Drawing.ContentAlignment.TopCenter
+		_Label1_0.BackColor = System.Drawing.SystemColors.Control
+		_Label1_0.Cursor = System.Windows.Forms.Cursors.Default
+		_Label1_0.ForeColor = System.Drawing.SystemColors.ControlText
+		_Label1_0.Location = New System.Drawing.Point(-208, 1072)
+		_Label1_0.Name = "_Label1_0"
+		_Label1_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+		_Label1_0.Size = New System.Drawing.Size(49, 17)
+		_Label1_0.TabIndex = 0
+		_Label1_0.Text = "Empty"
+		StatusStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.panel1, Me.panel2, Me.panel3, Me.panel4, Me.panel5})
+		StatusStrip1.Location = New System.Drawing.Point(0, 608)
+		StatusStrip1.Name = "StatusStrip1"
+		StatusStrip1.Size = New System.Drawing.Size(499, 22)
+		StatusStrip1.TabIndex = 764
+		StatusStrip1.Text = "StatusStrip1"
+		panel1.AutoSize = False
+		panel1.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+		panel1.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
+		panel1.Name = "panel1"
+		panel1.Size = New System.Drawing.Size(170, 17)
+		panel2.AutoSize = False
+		panel2.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+		panel2.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
+		panel2.Name = "panel2"
+		panel2.Size = New System.Drawing.Size(50, 17)
+		panel3.AutoSize = False
+		panel3.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+		panel3.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
+		panel3.Name = "panel3"
+		panel3.Size = New System.Drawing.Size(50, 17)
+		panel4.AutoSize = False
+		panel4.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+		panel4.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
+		panel4.Name = "panel4"
+		panel4.Size = New System.Drawing.Size(100, 17)
+		panel5.AutoSize = False
+		panel5.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
+		panel5.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
+		panel5.Name = "panel5"
+		panel5.Size = New System.Drawing.Size(40, 17)
+		Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+		Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+		Me.BackColor = System.Drawing.SystemColors.Control
+		Me.ClientSize = New System.Drawing.Size(499, 630)
+		Me.Controls.Add(lblLastErr)
+		Me.Controls.Add(StatusStrip1)
+		Me.Controls.Add(btnStep)
+		Me.Controls.Add(frmCassettes)
+		Me.Controls.Add(frmArm)
+		Me.Controls.Add(frmStatus)
+		Me.Controls.Add(btnStop)
+		Me.Controls.Add(frmStage)
+		Me.Controls.Add(frmSlideStates)
+		Me.Controls.Add(MainMenu1)
+		Me.Cursor = System.Windows.Forms.Cursors.Default
+		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+		Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+		Me.Location = New System.Drawing.Point(70, 74)
+		Me.MaximizeBox = False
+		Me.MinimizeBox = False
+		Me.Name = "frmLoader"
+		Me.RightToLeft = System.Windows.Forms.RightToLeft.No
+		Me.ShowInTaskbar = False
+		Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+		Me.Text = "Northwind Slide Loader Demonstrator"
+		Me.MainMenu1.ResumeLayout(False)
+		Me.MainMenu1.PerformLayout()
+		Me.frmCassettes.ResumeLayout(False)
+		Me._frmCassette_3.ResumeLayout(False)
+		Me._frmCassette_2.ResumeLayout(False)
+		Me._frmCassette_1.ResumeLayout(False)
+		Me._frmCassette_0.ResumeLayout(False)
+		Me.frmArm.ResumeLayout(False)
+		Me.frmStatus.ResumeLayout(False)
+		Me.frmStage.ResumeLayout(False)
+		Me.frmSlideStates.ResumeLayout(False)
+		Me.StatusStrip1.ResumeLayout(False)
+		Me.StatusStrip1.PerformLayout()
+		Me.ResumeLayout(False)
+		Me.PerformLayout()
+
+	End Sub
+#End Region
+End Class
