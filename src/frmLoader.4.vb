@@ -3,8 +3,6 @@ Imports PRIORLib
 Partial Friend Class frmLoader
 	Inherits System.Windows.Forms.Form
 
-    Private Declare Function timeGetTime Lib "WINMM.DLL" () As Integer
-	
 	'boolean variables used in polling the state of the slide loader
 	
 	Sub Setup()
@@ -31,6 +29,7 @@ Partial Friend Class frmLoader
     Public Sub mnuConnect_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuConnect.Click
 
         Dim p As Integer
+        Dim r As Integer
         Dim x As String
 
 
@@ -64,8 +63,9 @@ Partial Friend Class frmLoader
                 p = Val(x)
 
                 Application.DoEvents()
-                If mySL.Connect(p) = 0 Then Exit Do
-                MsgBox("Connection Failed: " & getErr(p), MsgBoxStyle.Critical)
+                r = mySL.Connect(p)
+                If r = 0 Then Exit Do
+                MsgBox("Connection Failed: " & getErr(r), MsgBoxStyle.Critical)
             Loop
             SaveSetting(My.Application.Info.Title, "comms", "SLport", p)
 
@@ -81,8 +81,9 @@ Partial Friend Class frmLoader
                 p = Val(x)
 
                 Application.DoEvents()
-                If myScan.Connect(p) = 0 Then Exit Do
-                MsgBox("Connection Failed: " & getErr(p), MsgBoxStyle.Critical)
+                r = myScan.Connect(p)
+                If r = 0 Then Exit Do
+                MsgBox("Connection Failed: " & getErr(r), MsgBoxStyle.Critical)
             Loop
             SaveSetting(My.Application.Info.Title, "comms", "controllerport", p)
 
@@ -634,6 +635,7 @@ Partial Friend Class frmLoader
 
         ' The joystick is disabled for the duration of the soak and re-enabled by stopSoak.
         soakInProgress = 1
+        panel2.Text = "0"
         mnuSoak.Text = "Stop Soak"
         myStage.JoystickEnable = False
     End Sub
@@ -644,6 +646,104 @@ Partial Friend Class frmLoader
         Me.mnuOptions.Enabled = True
         mnuSoak.Text = "Start Soak"
         myStage.JoystickEnable = True
+    End Sub
+
+    ''' <summary>
+    ''' One step of a soak for each status poll, soakInProgress being the step: 1 to 5 cycle each
+    ''' fitted slide to the stage and back, 100 and 101 rescan the fitted cassettes in turn. Each
+    ''' step gives the loader one command and waits until it is idle again before the next.
+    ''' </summary>
+    Private Sub doSoak()
+        Dim i As Integer
+        Dim pass As Integer
+        Dim d As Long
+
+        Try
+            If soakInProgress = 0 Then Exit Sub
+            If (SystemStatusFlags And 15728640) <> 4194304 Or (SystemStatusFlags And 16) = 16 Then Exit Sub
+
+            Select Case soakInProgress
+                Case 1
+                    ' The lowest fitted slide not yet processed; once all are, the round starts again.
+                    movingSlide = -1
+                    For pass = 1 To 2
+                        For i = 0 To 199
+                            If Slides(i).fitted And Not Slides(i).processed Then
+                                movingSlide = i
+                                Exit For
+                            End If
+                        Next
+                        If movingSlide >= 0 Then Exit For
+                        For i = 0 To 199
+                            Slides(i).processed = False
+                        Next
+                    Next
+                    If movingSlide < 0 Then
+                        MsgBox("No slides fitted - soak stopped", MsgBoxStyle.Exclamation)
+                        Call stopSoak()
+                        Exit Sub
+                    End If
+                    FromSlide = movingSlide
+                    Call moveIt(STAGESLIDE)
+                    soakInProgress = 2
+                Case 2
+                    If (SystemStatusFlags And 256) = 0 Then Exit Sub
+                    TransferState = 0
+                    If mnuStageRaster.Checked Then soakInProgress = 3 Else soakInProgress = 4
+                Case 3
+                    ' A small square on the stage, right, forward, left and back, one move at a time.
+                    myScan.IsMoving(d)
+                    If d Then Exit Sub
+                    Select Case TransferState
+                        Case 0
+                            myStage.MoveRelative(1000, 0)
+                        Case 1
+                            myStage.MoveRelative(0, 1000)
+                        Case 2
+                            myStage.MoveRelative(-1000, 0)
+                        Case 3
+                            myStage.MoveRelative(0, -1000)
+                        Case Else
+                            soakInProgress = 4
+                    End Select
+                    TransferState += 1
+                Case 4
+                    FromSlide = STAGESLIDE
+                    Call moveIt(movingSlide)
+                    soakInProgress = 5
+                Case 5
+                    Slides(movingSlide).processed = True
+                    panel2.Text = Val(panel2.Text) + 1
+                    soakInProgress = 1
+                Case 100
+                    ' The next fitted cassette after the one scanned last.
+                    For i = 1 To 4
+                        If Cassettes((CassetteBeingScanned + i) Mod 4).fitted Then
+                            CassetteBeingScanned = (CassetteBeingScanned + i) Mod 4
+                            mySL.ScanCassette(CassetteBeingScanned + 1)
+                            soakInProgress = 101
+                            Exit Sub
+                        End If
+                    Next
+                    MsgBox("No cassettes fitted - scan soak stopped", MsgBoxStyle.Exclamation)
+                    Call stopScansoak()
+                Case 101
+                    ' startScanSoak asks for slots 5, 10 ... 50 empty and every other slot fitted.
+                    For i = 1 To 50
+                        If mySL.SlideFitted(CassetteBeingScanned + 1, i) = (i Mod 5 = 0) Then
+                            Call stopScansoak()
+                            MsgBox("Scan soak stopped: cassette " & CassetteBeingScanned + 1 & " slot " & i & " is wrong", MsgBoxStyle.Exclamation)
+                            Exit Sub
+                        End If
+                    Next
+                    panel2.Text = Val(panel2.Text) + 1
+                    soakInProgress = 100
+                Case Else
+                    soakInProgress = -1
+            End Select
+        Catch ex As Exception
+            soakInProgress = -1
+        End Try
     End Sub
 
     Sub mnuSoak_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles mnuSoak.Click
@@ -666,6 +766,7 @@ Partial Friend Class frmLoader
 
         ' Unlike startSoak, this leaves the joystick enabled.
         soakInProgress = 100
+        panel2.Text = "0"
         mnuScanSoak.Text = "Stop Scan Soak"
     End Sub
 

@@ -63,11 +63,13 @@ Partial Friend Class frmLoader
     Dim btnScanArray As List(Of Button)
 
     ''' <summary>
-    ''' timeGetTime returns milliseconds since Windows started and wraps every 2^32 ms, about 49.7
-    ''' days. Declared As Integer, it arrives negative once uptime passes 2^31 ms, about 24.8 days,
-    ''' so an elapsed time taken from two readings can straddle that sign change.
+    ''' timeGetTime returns milliseconds since the system started and wraps every 2^32 ms, about 49.7
+    ''' days. As an Integer it turns negative once uptime passes 2^31 ms, about 24.8 days, so an
+    ''' elapsed time taken from two readings can straddle that sign change.
     ''' </summary>
-    Private Declare Function timeGetTime Lib "WINMM.DLL" () As Integer
+    Private Function timeGetTime() As Integer
+        Return Environment.TickCount
+    End Function
 
 #End Region
 
