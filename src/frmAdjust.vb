@@ -18,6 +18,8 @@ Public Class frmAdjust
     End Function
 
     Private Sub frmAdjust_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        ' Load runs again each time the dialog is shown, so the lines of the last showing go first.
+        Lines.Clear()
         ' Load the config file
         If File.Exists(INIFILE) Then
 
