@@ -22,6 +22,24 @@ Public Class SoakTests
     End Sub
 
     <Fact>
+    Public Sub SoaksWithNoSlideOrNoCassetteStopWithAMessage()
+        Run(Sub()
+                WriteSetup()
+                Connect({})
+                Expect(Ok, Ok)
+                Main.mnuSoak.PerformClick()
+                WaitFor(Function() soakInProgress = 0, "the soak to stop")
+                Expect(Ok, Ok)
+                Main.mnuScanSoak.PerformClick()
+                WaitFor(Function() soakInProgress = 0, "the scan soak to stop")
+                Assert.Contains(Messages, Function(m) m.Contains("No slides fitted"))
+                Assert.Contains(Messages, Function(m) m.Contains("No cassettes fitted"))
+                Assert.Equal("Start Soak", Main.mnuSoak.Text)
+                Assert.Equal("Start Scan Soak", Main.mnuScanSoak.Text)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub ScanSoakRescansWhileTheCassettesAreFilledAsAskedAndStopsAtAWrongSlot()
         Run(Sub()
                 WriteSetup()
