@@ -110,7 +110,7 @@ Friend Module Machine
         Return True
     End Function
 
-    ''' <summary>The refusal shared by the commands that work on a cassette, or 0.</summary>
+    ''' <summary>The refusal shared by the commands that work on a cassette, or 0; it first clears flags 32 and 64 of the last command.</summary>
     Public Function CassetteRefusal(ByVal cassette As Integer) As Integer
         Flags = Flags And 1024
         If Not Initialised Then Return -1
