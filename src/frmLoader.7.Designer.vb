@@ -562,7 +562,7 @@ Partial Class frmLoader
 		panel4.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
 		panel4.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
 		panel4.Name = "panel4"
-		panel4.Size = New System.Drawing.Size(100, 17)
+		panel4.Size = New System.Drawing.Size(130, 17)
 		panel5.AutoSize = False
 		panel5.BorderSides = System.Windows.Forms.ToolStripStatusLabelBorderSides.All
 		panel5.BorderStyle = System.Windows.Forms.Border3DStyle.Sunken
