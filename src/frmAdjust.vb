@@ -10,10 +10,10 @@ Public Class frmAdjust
 
         Dim s As String = line
         Dim s2 As String()
-        ' Splits on single spaces, so a line must read exactly "X = 5"; "X=5" leaves no third item
-        ' and throws, and non-numeric text throws in Convert.ToInt32.
-        s2 = s.Split(" ")
-        Return Convert.ToInt32(s2(2))
+        ' Splits on the equals sign, so "X = 5" and "X=5" both read; Convert.ToInt32 skips the
+        ' spaces around the value, and non-numeric text throws.
+        s2 = s.Split("=")
+        Return Convert.ToInt32(s2(1))
 
     End Function
 
@@ -27,9 +27,9 @@ Public Class frmAdjust
 
                 Dim line As String = rfile.ReadLine()
 
-                ' Reading stops at the first empty line, and Save rewrites the file from Lines
-                ' alone, so anything after that line is lost on save.
-                Do Until String.IsNullOrEmpty(line)
+                ' Every line is read to the end of the file, blank ones too, since Save rewrites
+                ' the file from Lines alone.
+                Do Until line Is Nothing
                     Lines.Add(line)
 
                     ' The three lines after a section header must be X, Y, Z in that order; they

@@ -380,16 +380,12 @@ Partial Friend Class frmLoader
 
             idx = Val(Mid(slideName, 11))
 
-            ' A move takes two clicks. The first left click records the source slide, and the next
-            ' click on any label hands the target to moveIt. A first click with any other button
-            ' asks for a barcode read on that slot instead.
+            ' A move takes two clicks. The first left click on a fitted slide, with no soak running
+            ' and the loader not busy, records the source slide, and the next click on any label
+            ' hands the target to moveIt. A first click with any other button asks for a barcode
+            ' read on that slot instead.
             If Not MouseIsDown Then
                 If e.Button = Windows.Forms.MouseButtons.Left Then
-                    ' These are set before the checks below, so the next click still reaches
-                    ' moveIt even when a check exits early.
-                    FromSlide = idx
-                    MouseIsDown = True
-
                     If (soakInProgress <> 0 And NotFromSoak) Then Exit Sub
                     If (mySL.Status And &H10) Then Exit Sub
                     If (Slides(idx).fitted) Then

@@ -468,7 +468,7 @@ Partial Friend Class frmLoader
 
             ' Any soak is stopped as soon as the global error bit is set.
             If soakInProgress <> 0 And (SystemStatusFlags And 1) = 1 Then
-                If soakInProgress > 100 Then
+                If soakInProgress >= 100 Then
                     Call stopScansoak()
                 Else
                     Call stopSoak()

@@ -78,7 +78,6 @@ Partial Class wayPoint
         'rbInactive
         '
         Me.rbInactive.AutoSize = True
-        Me.rbInactive.Checked = True
         Me.rbInactive.Location = New System.Drawing.Point(16, 29)
         Me.rbInactive.Name = "rbInactive"
         Me.rbInactive.Size = New System.Drawing.Size(63, 17)

@@ -7,7 +7,7 @@ Public Class wayPoint
     Private Sub wayPoint_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' Setting Checked here also fires CheckedChanged, which writes the same state back to
-        ' mySL. Values outside 0 to 3 leave the designer default, Inactive.
+        ' mySL. Values outside 0 to 3 leave no button checked.
         Select Case mySL.wayPointState
             Case 1
                 rbActive.Checked = True

@@ -96,9 +96,11 @@ Public Class LoaderTests
                 ScanCassette(Main._btnScan_0)
                 ClickSlide(5)
                 ClickSlide(STAGESLIDE)
+                Assert.DoesNotContain("MoveToStage", Log)
+                ' A slot of a cassette that is not fitted is refused by the loader.
+                ClickSlide(100, MouseButtons.Right)
                 Settle()
-                Assert.Equal("Last Err: INVALID SLIDE", Main.lblLastErr.Text)
-                Assert.Equal("INVALID SLIDE", Main.lblInvalidSlide.Text)
+                Assert.Equal("Last Err: INVALID CASSETTE", Main.lblLastErr.Text)
                 Assert.Equal("ERROR", Main.lblError.Text)
                 Raise(Main.lblLastErr, "OnClick", EventArgs.Empty)
                 Assert.Equal("", Main.lblLastErr.Text)

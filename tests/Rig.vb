@@ -184,9 +184,10 @@ Friend Module Rig
         Settle()
     End Sub
 
+    ''' <summary>A setup file as a hand edit leaves it: a blank line between sections, a value with no spaces.</summary>
     Public Sub WriteSetup()
         Directory.CreateDirectory(Path.GetDirectoryName(SetupFile))
-        File.WriteAllLines(SetupFile, {"[STAGE]", "X = 11", "Y = 12", "Z = 13", "[C1]", "X = 21", "Y = 22", "Z = 23"})
+        File.WriteAllLines(SetupFile, {"[STAGE]", "X = 11", "Y = 12", "Z = 13", "", "[C1]", "X=21", "Y = 22", "Z = 23"})
     End Sub
 
     Public Sub ScanCassette(ByVal button As Button)

@@ -51,9 +51,14 @@ Public Class SetupTests
         Run(Sub()
                 WriteSetup()
                 Connect({"1"})
+                ' The state the loader holds is shown when the dialog is first made, and kept.
+                mySL.wayPointState = 2
+                Global.SlideLoaderDemo.My.MyProject.Forms.wayPoint = Nothing
+                Dim kept As Boolean
                 Dim chosen As Integer
                 Expect(Sub(f)
                            Dim w = CType(f, wayPoint)
+                           kept = w.rbWaiting.Checked AndAlso mySL.wayPointState = 2
                            w.rbActive.PerformClick()
                            chosen = mySL.wayPointState
                            w.BeginInvoke(Sub()
@@ -62,6 +67,7 @@ Public Class SetupTests
                                          End Sub)
                        End Sub, Ok, Mover("btnZPlus"), Pressed(DialogResult.Yes), Mover())
                 Main.WayPointToolStripMenuItem.PerformClick()
+                Assert.True(kept)
                 Assert.Equal(1, chosen)
                 Assert.Contains("SlideLoader.SetAsWayPoint", Log)
                 Dim lines = File.ReadAllLines(SetupFile)
@@ -90,7 +96,7 @@ Public Class SetupTests
                        End Sub)
                 Main.mnuEditINI.PerformClick()
                 Assert.Equal(77D, shown)
-                Assert.Equal({"[STAGE]", "X = 11", "Y = 77", "Z = 13", "[C1]", "X = 21", "Y = 22", "Z = 23"}, File.ReadAllLines(SetupFile))
+                Assert.Equal({"[STAGE]", "X = 11", "Y = 77", "Z = 13", "", "[C1]", "X = 21", "Y = 22", "Z = 23"}, File.ReadAllLines(SetupFile))
                 Assert.Contains("SlideLoader.ReloadSetup", Log)
             End Sub)
     End Sub
