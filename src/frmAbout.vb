@@ -40,7 +40,7 @@ Friend Class frmAbout
         If My.Forms.frmLoader.mnuConnect.Text = "DisConnect" Then
             List1.Items.Add("CONNECTED TO:")
             ' With Version 1.2 and Revision 3 this reads "DLL Version 1.20.03".
-            List1.Items.Add("DLL Version " & Format(Globals_Renamed.myScan.Version, "0.00") & "." & Format(Globals_Renamed.myScan.Revision, "00"))
+            List1.Items.Add("DLL Version " & Format(Globals.myScan.Version, "0.00") & "." & Format(Globals.myScan.Revision, "00"))
 
             sStr = ""
             sFirm = ""
@@ -50,21 +50,21 @@ Friend Class frmAbout
             sVELZ = ""
             ' The last three outputs are passed in the order Z, X, Y. Only sStr is shown below.
             ' The serial number and firmware lines come from separate properties.
-            Globals_Renamed.myScan.QuerySystem(sStr, sFirm, sTestDate, sVELZ, sVELX, sVELY)
+            Globals.myScan.QuerySystem(sStr, sFirm, sTestDate, sVELZ, sVELX, sVELY)
 
             List1.Items.Add("Stage Controller: " & sStr)
 
-            List1.Items.Add("Controller Serial number: " & Globals_Renamed.myScan.SerialNumber)
+            List1.Items.Add("Controller Serial number: " & Globals.myScan.SerialNumber)
 
-            List1.Items.Add("Controller Firmare: " & Globals_Renamed.myScan.ControllerFirmwareVersion)
+            List1.Items.Add("Controller Firmare: " & Globals.myScan.ControllerFirmwareVersion)
 
             ' Indices 1 to 3 are the loader's X, Y and Z axes, in the order labelled here.
-            List1.Items.Add("Loader X Axis Firmware  : " & Globals_Renamed.mySL.ControllerFirmwareVersion(1))
-            List1.Items.Add("Loader Y Axis Firmware  : " & Globals_Renamed.mySL.ControllerFirmwareVersion(2))
-            List1.Items.Add("Loader Z Axis Firmware  : " & Globals_Renamed.mySL.ControllerFirmwareVersion(3))
+            List1.Items.Add("Loader X Axis Firmware  : " & Globals.mySL.ControllerFirmwareVersion(1))
+            List1.Items.Add("Loader Y Axis Firmware  : " & Globals.mySL.ControllerFirmwareVersion(2))
+            List1.Items.Add("Loader Z Axis Firmware  : " & Globals.mySL.ControllerFirmwareVersion(3))
 
             ' Any nonzero value counts as fitted, so both 1 and -1 (True) show the reader.
-            If Globals_Renamed.mySL.BarCodeReaderFitted <> 0 Then
+            If Globals.mySL.BarCodeReaderFitted <> 0 Then
                 List1.Items.Add("Barcode Reader Fitted")
             Else
                 List1.Items.Add("No Barcode Reader Detected")

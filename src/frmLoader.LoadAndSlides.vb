@@ -420,11 +420,11 @@ Partial Friend Class frmLoader
         frmAbout.Show()
     End Sub
 
-    Function getErr(ByRef err_Renamed As Integer) As String
+    Function getErr(ByRef errCode As Integer) As String
 
         ' These are the negative codes mapped to text. Any other value, including 0, gives
         ' "Unknown error".
-        Select Case err_Renamed
+        Select Case errCode
             Case -8
                 getErr = "Failed to find application data path"
             Case -5

@@ -5,7 +5,7 @@ Imports System.Runtime.InteropServices
 Imports System.IO
 
 
-Module Globals_Renamed
+Module Globals
     'Declare and define data structures
     Public objStreamWriter As IO.StreamWriter
     Public Declare Function timeGetTime Lib "WINMM.DLL" () As Integer
