@@ -8,12 +8,11 @@ Public Class frmAdjust
         ' sample line item:
         ' X = value
 
-        Dim s As String = line
-        Dim s2 As String()
+        Dim parts As String()
         ' Splits on the equals sign, so "X = 5" and "X=5" both read; Convert.ToInt32 skips the
         ' spaces around the value, and non-numeric text throws.
-        s2 = s.Split("=")
-        Return Convert.ToInt32(s2(1))
+        parts = line.Split("=")
+        Return Convert.ToInt32(parts(1))
 
     End Function
 
@@ -138,8 +137,7 @@ Public Class frmAdjust
 
     Private Sub ManualEditToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles ManualEditToolStripMenuItem.Click
 
-        Dim s As String = "Notepad.exe " & INIFILE
-        Shell(s, AppWinStyle.NormalFocus)
+        Shell("Notepad.exe " & INIFILE, AppWinStyle.NormalFocus)
 
         ' Shell returns without waiting for Notepad; closing stops this form's values from being
         ' saved over the manual edits.

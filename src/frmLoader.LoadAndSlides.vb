@@ -197,9 +197,6 @@ Partial Friend Class frmLoader
             LastCassettesFitted = 0
             ThisCassettesFitted = 0
 
-            Dim c As Integer
-            c = 0
-
             PollStatusFlags.Enabled = True
             TransferState = 0
             lblError.Text = ""
@@ -250,7 +247,6 @@ Partial Friend Class frmLoader
         Dim i As Integer
         Dim j As Integer
         Dim idx As Integer
-        Dim ua As System.Drawing.Color
         Try
             For i = 1 To 4
                 For j = 1 To 50
